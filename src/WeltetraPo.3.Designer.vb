@@ -1,0 +1,4 @@
+Partial Public Class WeltetraPo
+    Inherits DevExpress.XtraReports.UI.XtraReport
+
+End Class
