@@ -476,20 +476,20 @@ Public Class Weltetra
             rpt.TblTax.Rows.Add(row)
 
             'Product Details
-            rpt.cellsno.DataBindings.Add("Text", ds4Detail, "DeptClass.Dept_Products.SNo")
-            rpt.cellproduct.DataBindings.Add("Text", ds4Detail, "DeptClass.Dept_Products.ProductName")
-            rpt.cellgean.DataBindings.Add("Text", ds4Detail, "DeptClass.Dept_Products.EANCode")
-            rpt.cellHSNCode.DataBindings.Add("Text", ds4Detail, "DeptClass.Dept_Products.HSNCode")
-            rpt.cellColour.DataBindings.Add("Text", ds4Detail, "DeptClass.Dept_Products.Size")
-            rpt.cellSize.DataBindings.Add("Text", ds4Detail, "DeptClass.Dept_Products.Color")
-            rpt.cellQty.DataBindings.Add("Text", ds4Detail, "DeptClass.Dept_Products.StockOrdered")
+            rpt.cellsno.DataBindings.Add("Text", ds4Detail, "Products.SNo")
+            rpt.cellproduct.DataBindings.Add("Text", ds4Detail, "Products.ProductName")
+            rpt.cellgean.DataBindings.Add("Text", ds4Detail, "Products.EANCode")
+            rpt.cellHSNCode.DataBindings.Add("Text", ds4Detail, "Products.HSNCode")
+            rpt.cellSize.DataBindings.Add("Text", ds4Detail, "Products.Size")
+            rpt.cellColour.DataBindings.Add("Text", ds4Detail, "Products.Color")
+            rpt.cellQty.DataBindings.Add("Text", ds4Detail, "Products.StockOrdered")
             ' Product line amounts use the store report precision. Header and tax totals use
             ' _MRPPrecision.
-            rpt.cellPrice.DataBindings.Add("Text", ds4Detail, "DeptClass.Dept_Products.PurchasePrice", _StorePrecision4Reports)
-            rpt.cellGrossAmt.DataBindings.Add("Text", ds4Detail, "DeptClass.Dept_Products.BaseValue", _StorePrecision4Reports)
-            rpt.cellTaxDesc.DataBindings.Add("Text", ds4Detail, "DeptClass.Dept_Products.TaxDescription")
-            rpt.cellTaxAmt.DataBindings.Add("Text", ds4Detail, "DeptClass.Dept_Products.Vat", _StorePrecision4Reports)
-            rpt.cellTotAmt.DataBindings.Add("Text", ds4Detail, "DeptClass.Dept_Products.NetAmount", _StorePrecision4Reports)
+            rpt.cellPrice.DataBindings.Add("Text", ds4Detail, "Products.PurchasePrice", _StorePrecision4Reports)
+            rpt.cellGrossAmt.DataBindings.Add("Text", ds4Detail, "Products.BaseValue", _StorePrecision4Reports)
+            rpt.cellTaxDesc.DataBindings.Add("Text", ds4Detail, "Products.TaxDescription")
+            rpt.cellTaxAmt.DataBindings.Add("Text", ds4Detail, "Products.Vat", _StorePrecision4Reports)
+            rpt.cellTotAmt.DataBindings.Add("Text", ds4Detail, "Products.NetAmount", _StorePrecision4Reports)
 
             rpt.Visible = True
 
