@@ -207,8 +207,8 @@ Public Class Weltetra
                     Contactnumber = Contactnumber & ","
                 ElseIf XMLNode.Attributes("LandLine").Value <> "" Then
                     Contactnumber = Contactnumber & ","
-                ElseIf XMLNode.Attributes("Email").Value <> "" And XMLNode.Attributes("LandLine").Value <> "" Then
-                    Contactnumber = ""
+                ElseIf XMLNode.Attributes("Email").Value <> "" Then
+                    Contactnumber = Contactnumber & ","
                 End If
                 Contactnumber = Contactnumber & "Ph:" & XMLNode.Attributes("Mobile").Value
 
@@ -321,17 +321,17 @@ Public Class Weltetra
 
                 End If
 
-                ' City and CityName are read from the store node, not the supplier node. A zero
+                ' City, CityName and Pincode are read from the supplier node. A zero
                 ' City code skips the name, and a non-numeric one throws. The pincode gets the " -
                 ' " separator only when a city name is already there, e.g. "CityName - Pincode",
                 ' or just "Pincode" when City is 0.
-                If CDbl(XMLNode.Attributes("City").Value) <> 0 Then
-                    sb.Append(XMLNode.Attributes("CityName").Value)
+                If CDbl(strXmlNode2.Attributes("City").Value) <> 0 Then
+                    sb.Append(strXmlNode2.Attributes("CityName").Value)
                 End If
 
-                If XMLNode.Attributes("Pincode").Value <> String.Empty Then
+                If strXmlNode2.Attributes("Pincode").Value <> String.Empty Then
                     If sb.ToString <> "" Then sb.Append(" - ")
-                    sb.Append(XMLNode.Attributes("Pincode").Value)     'City Pincode
+                    sb.Append(strXmlNode2.Attributes("Pincode").Value)     'City Pincode
                 End If
 
                 rpt.lblCity.Text = sb.ToString

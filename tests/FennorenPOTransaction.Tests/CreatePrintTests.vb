@@ -33,6 +33,38 @@ Public Class CreatePrintTests
     End Sub
 
     <Fact()>
+    Public Sub StoreContactLinePutsCommasOnlyBetweenParts()
+        Clear(9102)
+        AddStore(9102, "shop@example.in", "", "9840012345", "")
+        AddSupplier(9102, 7, "Coimbatore")
+        AddOrder(9102, 42, False, True)
+        Assert.Contains(" e-mail: shop@example.in,Ph:9840012345", Print(9102, 42))
+
+        Clear(9103)
+        AddStore(9103, "", "", "9840012345", "33AAACF1234A1Z5")
+        AddSupplier(9103, 7, "Coimbatore")
+        AddOrder(9103, 42, False, True)
+        Assert.Contains("Ph:9840012345,GSTIN:33AAACF1234A1Z5", Print(9103, 42))
+    End Sub
+
+    <Fact()>
+    Public Sub SupplierCityLineComesFromTheSupplier()
+        Clear(9108)
+        AddStore(9108, "", "", "", "")
+        AddSupplier(9108, 7, "Coimbatore")
+        AddOrder(9108, 42, False, True)
+        Dim lines = Print(9108, 42)
+        Assert.Contains("Coimbatore - 641004", lines)
+        Assert.DoesNotContain("Chennai - 600018", lines)
+
+        Clear(9109)
+        AddStore(9109, "", "", "", "")
+        AddSupplier(9109, 0, "Coimbatore")
+        AddOrder(9109, 42, False, True)
+        Assert.Contains("641004", Print(9109, 42))
+    End Sub
+
+    <Fact()>
     Public Sub MissingRowsStopThePrint()
         Clear(9104)
         AddStore(9104, "", "", "", "")
