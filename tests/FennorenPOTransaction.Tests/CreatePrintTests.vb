@@ -33,6 +33,20 @@ Public Class CreatePrintTests
     End Sub
 
     <Fact()>
+    Public Sub StorePrecisionSetsTheDecimalsOfEveryAmount()
+        Clear(9110)
+        AddStore(9110, "", "", "", "", 0)
+        AddSupplier(9110, 7, "Coimbatore")
+        AddOrder(9110, 42, False, True)
+
+        Dim lines = Print(9110, 42)
+
+        Assert.Contains("3 | Cotton Socks | 8901234500035 | 6115 | Free | White | 3 | 133 | 400 | GST 12% | 48 | 448", lines)
+        Assert.Contains("GST 12% | 1650 | 198 | 1848", lines)
+        Assert.Contains("Total | 4150 | 323 | 4473", lines)
+    End Sub
+
+    <Fact()>
     Public Sub StoreContactLinePutsCommasOnlyBetweenParts()
         Clear(9102)
         AddStore(9102, "shop@example.in", "", "9840012345", "")

@@ -28,9 +28,9 @@ Module ShopRows
         Execute("DELETE FROM suppliers WHERE supplier_code = @p0", "S" & store)
     End Sub
 
-    Public Sub AddStore(ByVal store As Integer, ByVal email As String, ByVal landline As String, ByVal mobile As String, ByVal gst As String)
-        Execute("INSERT INTO stores VALUES (@p0, 'Fennoren Stores', '12 Anna Salai', 'Teynampet', 'Near Metro', 1, 'Chennai', '600018', @p1, @p2, @p3, @p4, 2)",
-                store, email, landline, mobile, gst)
+    Public Sub AddStore(ByVal store As Integer, ByVal email As String, ByVal landline As String, ByVal mobile As String, ByVal gst As String, Optional ByVal precision As Integer = 2)
+        Execute("INSERT INTO stores VALUES (@p0, 'Fennoren Stores', '12 Anna Salai', 'Teynampet', 'Near Metro', 1, 'Chennai', '600018', @p1, @p2, @p3, @p4, @p5)",
+                store, email, landline, mobile, gst, precision)
     End Sub
 
     Public Sub AddSupplier(ByVal store As Integer, ByVal cityCode As Integer, ByVal cityName As String)
