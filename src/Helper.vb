@@ -32,7 +32,7 @@ Namespace Global.Fennoren.Web.Help
 
         ''' <summary>The Format pattern for that many decimals: "0.00" for 2, "0" for 0.</summary>
         Public Shared Function GetPrecision4FormatFnc(ByVal precision As Integer) As String
-            If precision <= 0 Then Return "0"
+            If precision = 0 Then Return "0"
             Return "0." & New String("0"c, precision)
         End Function
 
