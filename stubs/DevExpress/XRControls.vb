@@ -27,10 +27,11 @@ Namespace Global.DevExpress.XtraReports.UI
 
         ' A control that holds controls writes those; any other writes its text, where it has one.
         Friend Overridable Sub WriteText(ByVal lines As List(Of String), ByVal row As DataRow)
+            Dim text = TextFor(row)
             If Controls.Count > 0 Then
                 Controls.ForEach(Sub(c) c.WriteText(lines, row))
-            ElseIf TextFor(row) <> "" Then
-                lines.Add(TextFor(row))
+            ElseIf text <> "" Then
+                lines.Add(text)
             End If
         End Sub
 
