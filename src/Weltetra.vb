@@ -370,7 +370,7 @@ Public Class Weltetra
                 ' Groups detail rows by tax code. The first row for a code creates its total and
                 ' later rows add to it. Example: two lines with the same code, BaseValue 100 and
                 ' 50, Vat 5 and 2.5, give one row with NetAmount 150 and Vat 7.5.
-                TaxArray = TAXTABLE.Select("PurchaseTaxCode=" & ds4Detail.Tables(0).Rows(c).Item("PurchaseTaxCode"))
+                TaxArray = TAXTABLE.Select("PurchaseTaxCode='" & ds4Detail.Tables(0).Rows(c).Item("PurchaseTaxCode") & "'")
                 If TaxArray.Length > 0 Then
                     ' The description shown for a code is taken from the last detail line carrying
                     ' that code.

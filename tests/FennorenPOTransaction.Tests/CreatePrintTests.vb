@@ -25,10 +25,10 @@ Public Class CreatePrintTests
         Dim products = Array.IndexOf(lines, "S.No | Product | EAN Code | HSNCode | Size | Colour | Qty | UnitPrice | GrossAmt | TaxDesc | TaxAmt | TotalAmt")
         Assert.Equal({"1 | Cotton Shirt | 8901234500011 | 6205 | M | Blue | 10 | 250.00 | 2500.00 | GST 5% | 125.00 | 2625.00",
                       "2 | Denim Jeans | 8901234500028 | 6203 | 32 | Black | 5 | 250.00 | 1250.00 | GST 12% | 150.00 | 1400.00",
-                      "3 | Cotton Socks | 8901234500035 | 6115 | Free | White | 3 | 133.33 | 400.00 | GST 12% | 48.00 | 448.00",
+                      "3 | Cotton Socks | 8901234500035 | 6115 | Free | White | 3 | 133.33 | 400.00 | GST 5% | 48.00 | 448.00",
                       " |  |  |  |  |  | 18 |  | 4150.00 |  | 323.00 | 4473.00"}, lines.Skip(products + 1).Take(4))
         Dim taxes = Array.IndexOf(lines, "TaxDescription | TaxableValue | TaxAmt | TotalAmt")
-        Assert.Equal({"GST 5% | 2500.00 | 125.00 | 2625.00", "GST 12% | 1650.00 | 198.00 | 1848.00", "Total | 4150.00 | 323.00 | 4473.00"},
+        Assert.Equal({"GST 5% | 2900.00 | 173.00 | 3073.00", "GST 12% | 1250.00 | 150.00 | 1400.00", "Total | 4150.00 | 323.00 | 4473.00"},
                      lines.Skip(taxes + 1).Take(3))
     End Sub
 
@@ -41,8 +41,8 @@ Public Class CreatePrintTests
 
         Dim lines = Print(9110, 42)
 
-        Assert.Contains("3 | Cotton Socks | 8901234500035 | 6115 | Free | White | 3 | 133 | 400 | GST 12% | 48 | 448", lines)
-        Assert.Contains("GST 12% | 1650 | 198 | 1848", lines)
+        Assert.Contains("3 | Cotton Socks | 8901234500035 | 6115 | Free | White | 3 | 133 | 400 | GST 5% | 48 | 448", lines)
+        Assert.Contains("GST 5% | 2900 | 173 | 3073", lines)
         Assert.Contains("Total | 4150 | 323 | 4473", lines)
     End Sub
 

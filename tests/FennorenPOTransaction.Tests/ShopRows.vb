@@ -38,14 +38,14 @@ Module ShopRows
                 "S" & store, cityCode, cityName)
     End Sub
 
-    ' Three lines under two tax codes, 5 and 12, or none.
+    ' Three lines under tax codes 5, 12 and 5, or none.
     Public Sub AddOrder(ByVal store As Integer, ByVal number As Integer, ByVal pending As Boolean, ByVal withLines As Boolean, Optional ByVal totalAmount As Decimal = 4473)
         Execute("INSERT INTO po_headers VALUES (@p0, '2026-12-01', 'PO', @p1, @p2, @p3, 18, 4150, 323, @p4, 1)", store, number, pending, "S" & store, totalAmount)
         If Not withLines Then Return
         Dim line = "INSERT INTO po_lines VALUES (@p0, '2026-12-01', 'PO', @p1, @p2, "
         Execute(line & "1, 'Cotton Shirt', '8901234500011', '6205', 'M', 'Blue', 10, 250, 2500, 5, 'GST 5%', 125, 2625)", store, number, pending)
         Execute(line & "2, 'Denim Jeans', '8901234500028', '6203', '32', 'Black', 5, 250, 1250, 12, 'GST 12%', 150, 1400)", store, number, pending)
-        Execute(line & "3, 'Cotton Socks', '8901234500035', '6115', 'Free', 'White', 3, 133.3333, 400, 12, 'GST 12%', 48, 448)", store, number, pending)
+        Execute(line & "3, 'Cotton Socks', '8901234500035', '6115', 'Free', 'White', 3, 133.3333, 400, 5, 'GST 5%', 48, 448)", store, number, pending)
     End Sub
 
     ' The lines of the report that CreatePrint returns, as ExportToText writes them.
