@@ -383,8 +383,8 @@ Public Class Weltetra
                     row1 = TAXTABLE.NewRow
                     row1.Item("PurchaseTaxCode") = ds4Detail.Tables(0).Rows(c).Item("PurchaseTaxCode")
                     row1.Item("TaxDescription") = ds4Detail.Tables(0).Rows(c).Item("TaxDescription")
-                    row1.Item("NetAmount") = ds4Detail.Tables(0).Rows(c).Item("BaseValue")
-                    row1.Item("Vat") = ds4Detail.Tables(0).Rows(c).Item("Vat")
+                    row1.Item("NetAmount") = Val(ds4Detail.Tables(0).Rows(c).Item("BaseValue"))
+                    row1.Item("Vat") = Val(ds4Detail.Tables(0).Rows(c).Item("Vat"))
 
                     TAXTABLE.Rows.Add(row1)
                 End If
