@@ -1,4 +1,0 @@
-Partial Public Class WeltetraPo
-    Inherits DevExpress.XtraReports.UI.XtraReport
-
-End Class
