@@ -79,7 +79,7 @@ Public Class Weltetra
             Dim _StorePrecision4Reports As String
             Dim SupplierResult As String
             Dim SupplierXMLDoc As XmlDocument
-            Dim strXmlNode2 As XmlNode
+            Dim SupplierXMLNode As XmlNode
             Dim Contactnumber As String
 
 
@@ -302,22 +302,22 @@ Public Class Weltetra
                     Throw New ApplicationException(SupplierResult & "-ssp_GetSupplierDetails4PrintOut")
                 End If
 
-                strXmlNode2 = SupplierXMLDoc.SelectSingleNode("//SupplierDetails/Supplier")
+                SupplierXMLNode = SupplierXMLDoc.SelectSingleNode("//SupplierDetails/Supplier")
 
-                If strXmlNode2.Attributes("SupplierName").Value <> String.Empty Then
-                    rpt.saddress1.Text = strXmlNode2.Attributes("SupplierName").Value & ","
+                If SupplierXMLNode.Attributes("SupplierName").Value <> String.Empty Then
+                    rpt.saddress1.Text = SupplierXMLNode.Attributes("SupplierName").Value & ","
                 End If
 
-                If strXmlNode2.Attributes("SPAddress1").Value <> String.Empty Then
-                    rpt.saddress2.Text = strXmlNode2.Attributes("SPAddress1").Value & ","
+                If SupplierXMLNode.Attributes("SPAddress1").Value <> String.Empty Then
+                    rpt.saddress2.Text = SupplierXMLNode.Attributes("SPAddress1").Value & ","
                 End If
 
-                If strXmlNode2.Attributes("SPAddress2").Value <> String.Empty Then
-                    rpt.saddress3.Text = strXmlNode2.Attributes("SPAddress2").Value & ","
+                If SupplierXMLNode.Attributes("SPAddress2").Value <> String.Empty Then
+                    rpt.saddress3.Text = SupplierXMLNode.Attributes("SPAddress2").Value & ","
                 End If
 
-                If strXmlNode2.Attributes("SPAddress3").Value <> String.Empty Then
-                    rpt.spin.Text = strXmlNode2.Attributes("SPAddress3").Value & ","
+                If SupplierXMLNode.Attributes("SPAddress3").Value <> String.Empty Then
+                    rpt.spin.Text = SupplierXMLNode.Attributes("SPAddress3").Value & ","
 
                 End If
 
@@ -325,28 +325,28 @@ Public Class Weltetra
                 ' City code skips the name, and a non-numeric one throws. The pincode gets the " -
                 ' " separator only when a city name is already there, e.g. "CityName - Pincode",
                 ' or just "Pincode" when City is 0.
-                If CDbl(strXmlNode2.Attributes("City").Value) <> 0 Then
-                    sb.Append(strXmlNode2.Attributes("CityName").Value)
+                If CDbl(SupplierXMLNode.Attributes("City").Value) <> 0 Then
+                    sb.Append(SupplierXMLNode.Attributes("CityName").Value)
                 End If
 
-                If strXmlNode2.Attributes("Pincode").Value <> String.Empty Then
+                If SupplierXMLNode.Attributes("Pincode").Value <> String.Empty Then
                     If sb.ToString <> "" Then sb.Append(" - ")
-                    sb.Append(strXmlNode2.Attributes("Pincode").Value)     'City Pincode
+                    sb.Append(SupplierXMLNode.Attributes("Pincode").Value)     'City Pincode
                 End If
 
                 rpt.lblCity.Text = sb.ToString
 
                 'MOBILE AND LANDLINE FOR SUPPLIER
 
-                If strXmlNode2.Attributes("SPLandLine").Value <> String.Empty Or strXmlNode2.Attributes("SPMobile").Value <> String.Empty Then
+                If SupplierXMLNode.Attributes("SPLandLine").Value <> String.Empty Or SupplierXMLNode.Attributes("SPMobile").Value <> String.Empty Then
                     ' When only one of landline and mobile is set, the other label still prints
                     ' with nothing after it.
-                    rpt.stele.Text = "Tele:" & strXmlNode2.Attributes("SPLandLine").Value & ",Ph:" & strXmlNode2.Attributes("SPMobile").Value
+                    rpt.stele.Text = "Tele:" & SupplierXMLNode.Attributes("SPLandLine").Value & ",Ph:" & SupplierXMLNode.Attributes("SPMobile").Value
                 End If
 
                 ''gstin FOR SUPPLIER
-                If strXmlNode2.Attributes("GSTNumber").Value <> String.Empty Then
-                    rpt.lblGSTIN.Text = "GSTIN :" & strXmlNode2.Attributes("GSTNumber").Value
+                If SupplierXMLNode.Attributes("GSTNumber").Value <> String.Empty Then
+                    rpt.lblGSTIN.Text = "GSTIN :" & SupplierXMLNode.Attributes("GSTNumber").Value
                 End If
 
 
