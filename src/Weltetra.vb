@@ -69,9 +69,7 @@ Public Class Weltetra
             Dim cell As XRTableCell
             Dim row As XRTableRow
             Dim TAXTABLE As DataTable
-            Dim Tax As String
             Dim Font As Font
-            Dim Size As Integer
             Dim TaxArray As Array
             Dim row1 As DataRow
             Dim RowTotal As DataRow
@@ -393,8 +391,6 @@ Public Class Weltetra
 
             TAXTABLE.AcceptChanges()
 
-            Tax = "Tahoma"
-            Size = 8
             ' This bold font is applied only to the Total row of the tax table.
             Font = New Drawing.Font("Tahoma", 8.25, FontStyle.Bold)
 
